@@ -1,0 +1,70 @@
+Namespace ConnectIt_Configuration
+Partial Class frmConfiguration
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents tabpAdvancedDocumentTransfer As System.Windows.Forms.TabPage
+    Friend WithEvents tabProducts As System.Windows.Forms.TabControl
+    Friend WithEvents tabpProductSales As System.Windows.Forms.TabPage
+    Friend WithEvents grpProductSales As System.Windows.Forms.GroupBox
+    Friend WithEvents cboProductDescriptionSales As System.Windows.Forms.ComboBox
+    Friend WithEvents lblProductDescriptionSales As System.Windows.Forms.Label
+    Friend WithEvents cboProductCodeSales As System.Windows.Forms.ComboBox
+    Friend WithEvents lblProductCodeSales As System.Windows.Forms.Label
+    Friend WithEvents tabpProductPurchase As System.Windows.Forms.TabPage
+    Friend WithEvents cboProductCommentSales As System.Windows.Forms.ComboBox
+    Friend WithEvents lblProductCommentSales As System.Windows.Forms.Label
+    Friend WithEvents chkProductZeroQuantitySales As System.Windows.Forms.CheckBox
+    Friend WithEvents chkProductZeroPriceSales As System.Windows.Forms.CheckBox
+    Friend WithEvents tabpProductAll As System.Windows.Forms.TabPage
+    Friend WithEvents grpProductAll As System.Windows.Forms.GroupBox
+    Friend WithEvents txtProductDefaultCodeNonTaxable As System.Windows.Forms.TextBox
+    Friend WithEvents lblProductDefaultCodeNonTaxable As System.Windows.Forms.Label
+    Friend WithEvents txtProductDefaultCodeTaxable As System.Windows.Forms.TextBox
+    Friend WithEvents lblProductDefaultCodeTaxable As System.Windows.Forms.Label
+    Friend WithEvents lblProductVendorName As System.Windows.Forms.Label
+    Friend WithEvents chkProductNotExistAllowed As System.Windows.Forms.CheckBox
+    Friend WithEvents txtChargeDefaultCodeNonTaxable As System.Windows.Forms.TextBox
+    Friend WithEvents lblChargeDefaultCodeNonTaxable As System.Windows.Forms.Label
+    Friend WithEvents txtChargeDefaultCodeTaxable As System.Windows.Forms.TextBox
+    Friend WithEvents lblChargeDefaultCodeTaxable As System.Windows.Forms.Label
+    Friend WithEvents chkChargeNotExistAllowed As System.Windows.Forms.CheckBox
+    Friend WithEvents tabpAdvancedWizards As System.Windows.Forms.TabPage
+    Friend WithEvents chkProductOverrideDescriptionSales As System.Windows.Forms.CheckBox
+    Friend WithEvents cboProductVendorName As System.Windows.Forms.ComboBox
+    Friend WithEvents chkCustWizardLoadCurrency As System.Windows.Forms.CheckBox
+    Friend WithEvents chkCustWizardLoadTaxCode As System.Windows.Forms.CheckBox
+    Friend WithEvents lblCustVatRefField As System.Windows.Forms.Label
+    Friend WithEvents CustVatRefField As System.Windows.Forms.ComboBox
+    Friend WithEvents chkCustVatRefInQW As System.Windows.Forms.CheckBox
+    Friend WithEvents cboZeroRatedTaxCode As System.Windows.Forms.ComboBox
+    Friend WithEvents lblZeroRatedTaxCode As System.Windows.Forms.Label
+    Friend WithEvents cboEuroTaxCode As System.Windows.Forms.ComboBox
+    Friend WithEvents lblEuroTaxCode As System.Windows.Forms.Label
+    Friend WithEvents chkEnableEuroTaxCode As System.Windows.Forms.CheckBox
+    Friend WithEvents cboSageCompanyUserSelect As System.Windows.Forms.CheckBox
+    Friend WithEvents tabpDocumentSageDef As System.Windows.Forms.TabPage
+    Friend WithEvents grpDocumentSageDefaultsGeneral As System.Windows.Forms.GroupBox
+    Friend WithEvents txtSageGenDefaultCurrency As System.Windows.Forms.TextBox
+    Friend WithEvents lblDefaultCurrencyCode As System.Windows.Forms.Label
+    Friend WithEvents grpDocumentSageDefaultsSales As System.Windows.Forms.GroupBox
+    Friend WithEvents lblSageSalesEarlySettlementDays2 As System.Windows.Forms.Label
+    Friend WithEvents nudSageSalesOrderDiscount As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblSageSalesOrderDiscount As System.Windows.Forms.Label
+    Friend WithEvents nudSageSalesEarlySettlementDays As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblSageSalesEarlySettlementDays As System.Windows.Forms.Label
+    Friend WithEvents nudSageSalesEarlySettlementDiscount As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblSageSalesEarlySettlementDiscount As System.Windows.Forms.Label
+    Friend WithEvents txtRequestedDelivery As System.Windows.Forms.TextBox
+    Friend WithEvents lblRequestedDelivery As System.Windows.Forms.Label
+    Friend WithEvents txtPromisedDelivery As System.Windows.Forms.TextBox
+    Friend WithEvents lblPromisedDelivery As System.Windows.Forms.Label
+    Friend WithEvents chkUseAlternatePrice As System.Windows.Forms.CheckBox
+    Friend WithEvents tabProductPurchaseDocuments As System.Windows.Forms.TabControl
+    Friend WithEvents tabpProductPurchaseMain As System.Windows.Forms.TabPage
+    Friend WithEvents grpProductPurchaseMain As System.Windows.Forms.GroupBox
+    Friend WithEvents chkProductOverrideDescriptionPurchase As System.Windows.Forms.CheckBox
+    Friend WithEvents chkProductZeroPricePurchase As System.Windows.Forms.CheckBox
+    Friend WithEvents chkProductZeroQuantityPurchase As System.Windows.Forms.CheckBox
+    Friend WithEvents cboProductCommentPurchase As System.Windows.Forms.ComboBox
+End Class
+End Namespace
