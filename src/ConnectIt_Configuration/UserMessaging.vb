@@ -1,5 +1,5 @@
 Namespace ConnectIt_Configuration
-Friend Module UserMessaging
+Public Class UserMessaging
 
 #Region "Error Message Handlers"
     Public Sub ErrorMessage(ByRef msg As String)
@@ -41,5 +41,5 @@ Friend Module UserMessaging
 
 #End Region
 
-End Module
+End Class
 End Namespace

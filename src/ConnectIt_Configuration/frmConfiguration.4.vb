@@ -30,10 +30,10 @@ Partial Public Class frmConfiguration
 
 
             'Load the settings from the XML File
-            pobjConfigMain = New hit.Shared.Config.Settings(IIf(String.IsNullOrEmpty(ConfigurationManager.AppSettings("ConfigFileNameMain")), My.Application.Info.DirectoryPath & "\cit_main.xml", ConfigurationManager.AppSettings("ConfigFileNameMain")).ToString)
+            pobjConfigMain = New Settings(IIf(String.IsNullOrEmpty(ConfigurationManager.AppSettings("ConfigFileNameMain")), My.Application.Info.DirectoryPath & "\cit_main.xml", ConfigurationManager.AppSettings("ConfigFileNameMain")).ToString, True)
             ' For both files, a missing or empty app setting falls back to a file of that name in
             ' the program's folder.
-            pobjConfigDoc = New hit.Shared.Config.Settings(IIf(String.IsNullOrEmpty(ConfigurationManager.AppSettings("ConfigFileNameDoc")), My.Application.Info.DirectoryPath & "\cit_doc.xml", ConfigurationManager.AppSettings("ConfigFileNameDoc")).ToString)
+            pobjConfigDoc = New Settings(IIf(String.IsNullOrEmpty(ConfigurationManager.AppSettings("ConfigFileNameDoc")), My.Application.Info.DirectoryPath & "\cit_doc.xml", ConfigurationManager.AppSettings("ConfigFileNameDoc")).ToString, True)
 
             'SETTINGS
             'Sage

@@ -4,8 +4,6 @@ Partial Class frmConfiguration
 
 #Region "Form Events"
 
-    Private pobjUM As hit.Shared.Response.UserMessaging
-
 #End Region
 
 
@@ -161,12 +159,12 @@ Partial Class frmConfiguration
 
     Private Sub btnTestQWConnection_Click(sender As Object, e As EventArgs) Handles btnTestQWConnection.Click
 
-        Dim objQW As hit.QuoteWerks.Database = Nothing
+        Dim objQW As hitQWDBConnection = Nothing
 
         Try
             Cursor = Cursors.WaitCursor
 
-            objQW = New hit.QuoteWerks.Database(Me.cboQWEdition.Text, Me.chkQWRehosted.Checked, Me.txtQWServer.Text, Me.txtQWLogon.Text, Me.txtQWPassword.Text, Me.txtQWDBName.Text, Me.txtQWDBOwner.Text, -1)
+            objQW = New hitQWDBConnection(Me.cboQWEdition.Text, Me.chkQWRehosted.Checked, Me.txtQWServer.Text, Me.txtQWLogon.Text, Me.txtQWPassword.Text, Me.txtQWDBName.Text, Me.txtQWDBOwner.Text)
             If objQW.TestConnection Then
                 pobjUM.InformationMessage("Logon Information Tested OK!")
             End If

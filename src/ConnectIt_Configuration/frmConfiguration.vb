@@ -37,14 +37,9 @@ Partial Public Class frmConfiguration
     ''' throws a NullReferenceException. Both share one type, so each call site must name the right
     ''' field.
     ''' </summary>
-    Private pobjConfigMain As hit.[Shared].Config.Settings
-    Private pobjConfigDoc As hit.[Shared].Config.Settings
-    ''' <summary>
-    ''' Nothing until assigned, like the other object fields below.
-    ''' </summary>
-    Private pobjUM As hit.[Shared].Response.UserMessaging
+    Private pobjConfigMain As Settings
+    Private pobjConfigDoc As Settings
     Private pobjSage As hit.Sage200.Functions
-    Private pobjFunc As hit.[Shared].General.Functions
 End Class
 
 End Namespace
