@@ -1469,7 +1469,7 @@ Public Class Settings
                     Dim drNew As DataRow = m_ds.Tables("Document").NewRow
                     drNew.Item("Active") = dr("Active")
                     drNew.Item("QWDocumentType") = dr("DocType").ToString
-                    drNew.Item("SageDocumentType") = dr("DestinationDocType").ToString
+                    drNew.Item("DestinationDocType") = dr("DestinationDocType").ToString
                     drNew.Item("QWStartingStatus") = dr("StatusStart").ToString
                     drNew.Item("QWEndingStatus") = dr("StatusEnd").ToString
                     drNew.Item("ChangeSign") = dr("ChangeSign").ToString
@@ -2440,7 +2440,7 @@ Public Class Settings
                 ' The caller's spelling is kept rather than the row's, since the match ignores
                 ' case.
                 m_DocType = strDocType
-                m_DestinationDocType = dr("SageDocumentType").ToString
+                m_DestinationDocType = dr("DestinationDocType").ToString
                 m_StatusStart = strDocStatus
                 m_StatusEnd = dr("QWEndingStatus").ToString
                 m_ChangeSign = dr("ChangeSign").ToString
