@@ -117,9 +117,9 @@ Public Class FormTests
     Public Sub GridRowAddedByTheUserGetsTheDefaults()
         OpenForm("SageCompany", "DemoData")
         Dim grd As DataGridView = ShowGrid()
-        ' The user enters the grid's new row; the defaults go to the row before the new one.
+        ' The user enters the grid's new row; the row then being edited holds the defaults.
         grd.CurrentCell = grd.Rows(grd.NewRowIndex).Cells("QWStartingStatus")
-        Dim rowAdded As DataGridViewRow = grd.Rows(grd.RowCount - 2)
+        Dim rowAdded As DataGridViewRow = grd.CurrentRow
         Assert.AreEqual("QUOTE", rowAdded.Cells("QWDocumentType").Value)
         Assert.AreEqual("Sales Order", rowAdded.Cells("SageDocumentType").Value)
         Assert.AreEqual(True, rowAdded.Cells("Active").Value)
