@@ -45,6 +45,8 @@ Public Class SettingsTests
         Assert.AreEqual("&QWDH_DocNo", objSettings.MacroSalesNotes01)
         Assert.IsFalse(New Settings(strFolder, "QUOTE", "Lost").DocTypeOK)
         Assert.IsFalse(New Settings(strFolder, "ORDER", "Won").DocTypeOK)
+        File.Delete(Path.Combine(strFolder, "cit_doc.xml"))
+        Assert.IsFalse(New Settings(strFolder, "QUOTE", "Won").DocTypeOK)
     End Sub
 
     <Test>

@@ -1534,7 +1534,7 @@ Public Class Settings
                     ' A conversion failure for SageIsInstant stores False instead of ending the
                     ' import; no other option in this loop has that guard.
                     Try
-                        If dv.Count > 0 Then dv.Item(0).Item("OptionValue") = IIf(IsNumeric(dr("SpareInt06").ToString), False, CBool(dr("SpareInt06")))
+                        If dv.Count > 0 Then dv.Item(0).Item("OptionValue") = IIf(IsNumeric(dr("SpareInt06").ToString), CBool(dr("SpareInt06")), False)
                     Catch ex As Exception
                         If dv.Count > 0 Then dv.Item(0).Item("OptionValue") = False
                     End Try
@@ -1602,7 +1602,7 @@ Public Class Settings
                     If dv.Count > 0 Then dv.Item(0).Item("OptionValue") = dr("SageDocNumberDestination").ToString
                     dv = m_ds.Tables("ConfigValues").DefaultView
                     dv.RowFilter = "OptionName='SagePurchaseDocNumDestination'"
-                    If dv.Count > 0 Then dv.Item(0).Item("OptionValue") = IIf(String.IsNullOrEmpty(dr("SpareText12").ToString), m_SageSalesDocNumDestination, dr("SpareText12").ToString)
+                    If dv.Count > 0 Then dv.Item(0).Item("OptionValue") = IIf(String.IsNullOrEmpty(dr("SpareText12").ToString), dr("SageDocNumberDestination").ToString, dr("SpareText12").ToString)
                     dv = m_ds.Tables("ConfigValues").DefaultView
                     dv.RowFilter = "OptionName='SageCreationDateTransferred'"
                     If dv.Count > 0 Then dv.Item(0).Item("OptionValue") = CBool(dr("SpareBool04").ToString)
@@ -1663,7 +1663,8 @@ Public Class Settings
                     If dv.Count > 0 Then dv.Item(0).Item("OptionValue") = dr("SpareText01").ToString
                     dv = m_ds.Tables("ConfigValues").DefaultView
                     dv.RowFilter = "OptionName='ProductCodeTrim'"
-                    If dv.Count > 0 Then dv.Item(0).Item("OptionValue") = dr("SpareText01").ToString
+                    ' No legacy column is read for this flag, so the import turns it off.
+                    If dv.Count > 0 Then dv.Item(0).Item("OptionValue") = False
                     dv = m_ds.Tables("ConfigValues").DefaultView
                     dv.RowFilter = "OptionName='ProductDescriptionField'"
                     ' Blank falls back to Description, which GetSettingsInfo later swaps for the
@@ -1772,7 +1773,7 @@ Public Class Settings
     ''' Reads cit_main.xml into the typed fields. An option absent from the file leaves its field at
     ''' the initialiser, or Nothing. An option that is present but blank, where CBool or CInt
     ''' converts it, throws InvalidCastException and stops the read. The exceptions are the options
-    ''' guarded by IsNumeric or read by text comparison.
+    ''' guarded by IsNumeric or a blank check, or read by text comparison.
     ''' </summary>
     Private Function GetSettingsInfo(ByRef filePath As String) As Boolean
 
@@ -1802,7 +1803,7 @@ Public Class Settings
         If dv.Count > 0 Then m_SageVersion = dv.Item(0).Item("OptionValue").ToString
         dv = dsConfig.Tables("ConfigValues").DefaultView
         dv.RowFilter = "OptionName='SageIsInstant'"
-        If dv.Count > 0 Then m_SageIsInstant = IIf(String.IsNullOrEmpty(dv.Item(0).Item("OptionValue").ToString), False, CBool(dv.Item(0).Item("OptionValue").ToString))
+        If dv.Count > 0 Then m_SageIsInstant = If(String.IsNullOrEmpty(dv.Item(0).Item("OptionValue").ToString), False, CBool(dv.Item(0).Item("OptionValue").ToString))
         dv = dsConfig.Tables("ConfigValues").DefaultView
         dv.RowFilter = "OptionName='SageLogon'"
         If dv.Count > 0 Then m_SageLogon = dv.Item(0).Item("OptionValue").ToString
@@ -2430,6 +2431,9 @@ Public Class Settings
             ' DataSet, and GetOption or SetOption find ConfigValues only if cit_doc.xml holds that
             ' table.
             m_ds = dsDoc
+        Else
+            ' With no document file there is no row to match, and DocTypeOK stays False.
+            Return True
         End If
 
         ' The scan does not stop at a match, so when several active rows fit, the last one sets
