@@ -13,6 +13,7 @@ Public Class FormTests
         Assert.AreEqual("DemoData", frm.txtSageCompany.Text)
         Assert.IsTrue(frm.chkSageMultiVendorAllowed.Checked)
         Assert.AreEqual(30, frm.nudCustNCharacterFind.Value)
+        Assert.AreEqual("2025", frm.cboSageVersion.Text)
         Assert.AreEqual("Open", frm.grdDocumentSettings.Rows(0).Cells("QWStartingStatus").Value)
         StringAssert.EndsWith("v" & GetType(frmConfiguration).Assembly.GetName.Version.ToString, frm.Text)
     End Sub
@@ -44,6 +45,11 @@ Public Class FormTests
         StringAssert.StartsWith("The field name for the Sage Sales Document Number destination has not been entered.", strBoxes(0))
         StringAssert.StartsWith("The field for the Sage Purchase Document Number destination cannot be a numeric field", strBoxes(1))
         Assert.AreEqual("", New Settings("cit_main.xml", True).GetOption("MultiVendorAllowed"))
+
+        ' A start that fails partway leaves Save disabled, so no default is written over the file.
+        frm.Dispose()
+        StringAssert.StartsWith("An error occurred starting the ConnectIt Configuration utility.", OpenForm("CustNCharacterFind", "99").Single)
+        Assert.IsFalse(frm.btnSave.Enabled)
     End Sub
 
     <Test>

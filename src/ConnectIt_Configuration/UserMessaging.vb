@@ -7,7 +7,7 @@ Public Class UserMessaging
     End Sub
 
     Public Sub FatalErrorMessage(ByRef msg As String)
-        MsgBox(msg, MsgBoxStyle.Exclamation, My.Application.Info.ProductName)
+        MsgBox(msg, MsgBoxStyle.Critical, My.Application.Info.ProductName)
     End Sub
 #End Region
 

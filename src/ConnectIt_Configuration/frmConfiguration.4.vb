@@ -19,9 +19,10 @@ Partial Public Class frmConfiguration
 
 #Region "Form Load"
     Private Sub frmConfiguration_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim scrSplash As Splash = Nothing
         Try
             Cursor = Cursors.AppStarting
-            Dim scrSplash As New Splash
+            scrSplash = New Splash
             scrSplash.Show()
             scrSplash.Update()
             ' The designer title must hold placeholders {0} to {3}, which take the major, minor,
@@ -120,11 +121,14 @@ Partial Public Class frmConfiguration
             ' Set only after every group has been loaded. Until then SetControlStates and the
             ' company LostFocus handler do nothing, so change events raised while options are
             ' being filled in cannot clear or default their values. If loading fails it stays
-            ' False, and those handlers keep doing nothing.
+            ' False, and those handlers keep doing nothing; Save is then disabled, so the groups
+            ' never loaded cannot write their designer defaults over the stored options.
             pblnConfigLoaded = True
             scrSplash.Close()
             scrSplash = Nothing
         Catch ex As Exception
+            If scrSplash IsNot Nothing Then scrSplash.Close()
+            btnSave.Enabled = False
             pobjUM.ErrorMessage("An error occurred starting the ConnectIt Configuration utility." & ControlChars.CrLf & ControlChars.CrLf & ex.Message)
         Finally
             ' Runs after pblnConfigLoaded is set, so all dependent controls get their enabled
@@ -482,15 +486,14 @@ Partial Public Class frmConfiguration
                 cboZeroRatedTaxCode.Enabled = False
             End If
 
-            ' This block runs after the chkEnableEuroTaxCode block above and overrides it. With
-            ' chkCustVatRefInQW ticked, both tax combos are enabled whatever chkEnableEuroTaxCode
-            ' or pblnTaxLoaded say.
+            ' This block runs after the chkEnableEuroTaxCode block above. With chkCustVatRefInQW
+            ' ticked, the tax combos keep the state that block gives them.
             If chkCustVatRefInQW.Checked Then
                 CustVatRefField.Enabled = True
                 chkCustWizardLoadTaxCode.Enabled = True
                 chkEnableEuroTaxCode.Enabled = True
-                cboEuroTaxCode.Enabled = True
-                cboZeroRatedTaxCode.Enabled = True
+                cboEuroTaxCode.Enabled = chkEnableEuroTaxCode.Checked And pblnTaxLoaded
+                cboZeroRatedTaxCode.Enabled = chkEnableEuroTaxCode.Checked And pblnTaxLoaded
             Else
                 CustVatRefField.Enabled = False
                 chkCustWizardLoadTaxCode.Enabled = False

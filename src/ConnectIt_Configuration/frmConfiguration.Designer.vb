@@ -545,7 +545,7 @@ Partial Class frmConfiguration
         Me.cboSageVersion.Name = "cboSageVersion"
         Me.cboSageVersion.Size = New System.Drawing.Size(54, 21)
         Me.cboSageVersion.TabIndex = 0
-        Me.cboSageVersion.Tag = "SageVersion,Integer,2024"
+        Me.cboSageVersion.Tag = "SageVersion,Integer,2025"
         '
         'lblVersion
         '
