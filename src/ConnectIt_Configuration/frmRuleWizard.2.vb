@@ -29,8 +29,9 @@ Partial Public Class frmRuleWizard
     ''' already in a combo's data source.
     ''' </summary>
     Private Sub frmProductWizard_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim objSplash As Splash = Nothing
         Try
-            Dim objSplash As New Splash
+            objSplash = New Splash
             objSplash.Show()
             objSplash.Update()
             Try
@@ -297,8 +298,8 @@ Partial Public Class frmRuleWizard
                     ' Append is filled for every macro, not only the "13" case above.
                     txtAppend.Text = ((pdrRule("Append")).ToString)
                     ' This comparison is case-sensitive, unlike the one above, so only the exact
-                    ' text "True" ticks the case-sensitive box.
-                    If pdrRule("ArgumentMacro") = "True" Then
+                    ' text "True" that the save writes ticks the case-sensitive box.
+                    If pdrRule("CaseSensitive") = "True" Then
                         chkCaseSensitive.Checked = True
                     Else
                         chkCaseSensitive.Checked = False
@@ -314,6 +315,7 @@ Partial Public Class frmRuleWizard
             objSplash.Close()
         Catch ex As Exception
             ' On any load failure the configuration form is shown again before this dialog closes.
+            If objSplash IsNot Nothing Then objSplash.Close()
             frmConfiguration.Show()
             pobjUM.FatalErrorMessage("An error occurred starting the ConnectIt-Workflow Rule Wizard." + vbCrLf + vbCrLf + ex.Message)
             Me.Close()

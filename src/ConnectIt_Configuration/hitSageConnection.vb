@@ -776,7 +776,7 @@ Partial Public Class hitSageConnection
     End Function
 
     Public Function GetDefaultSalesCurrency() As Integer
-        Dim sReturn As String = ""
+        Dim sReturn As String = "0"
 
         Try
 
@@ -792,7 +792,7 @@ Partial Public Class hitSageConnection
             Const ERROR_DESC As String = "Fatal Error getting default sage currency."
             UserMessaging.FatalErrorMessage(ERROR_DESC & vbNewLine & vbNewLine & ex.Message)
         Finally
-            ' Runs in Finally, so the conversion happens even after the error message is shown.
+            ' Runs in Finally, so after the error message is shown the result is 0.
             GetDefaultSalesCurrency = CInt(sReturn)
         End Try
 
