@@ -1,4 +1,3 @@
-Imports hit.Outlook
 Imports System.IO
 Imports System.Data.OleDb
 

@@ -1,5 +1,4 @@
 Imports hit.Shared.General
-Imports hit.Shared.Response
 
 Namespace ConnectIt_Configuration
 Partial Public Class frmConfiguration

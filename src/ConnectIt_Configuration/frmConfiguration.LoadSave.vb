@@ -1,6 +1,4 @@
 Imports hit.Shared.General
-Imports hit.ConnectIt
-Imports hit.QuoteWerks
 Imports hit.Sage200
 
 Imports System.Configuration

@@ -1,11 +1,6 @@
 Imports System.ComponentModel
 Imports hit.[Shared].General
-Imports hit.[Shared].Forms
-Imports hit.[Shared].Response
-Imports hit.[Shared].Config
-Imports hit.[Shared].Interfaces
 Imports hit.Sage200
-Imports hit.Quotewerks
 
 
 Namespace ConnectIt_Configuration
