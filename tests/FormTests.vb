@@ -71,11 +71,11 @@ Public Class FormTests
 
         frm.chkCustVatRefInQW.Checked = True
         Assert.IsTrue(frm.chkEnableEuroTaxCode.Enabled)
-        Assert.AreEqual(0, frm.CustVatRefField.SelectedIndex)
+        Assert.AreEqual(0, frm.cboCustVatRefField.SelectedIndex)
         frm.chkCustVatRefInQW.Checked = False
         Assert.IsFalse(frm.chkEnableEuroTaxCode.Enabled)
 
-        Dim strBoxes As List(Of String) = Answer(Sub() frm.cboSageCompanyUserSelect.Checked = True)
+        Dim strBoxes As List(Of String) = Answer(Sub() frm.chkSageCompanyUserSelect.Checked = True)
         Assert.AreEqual("Default Company", frm.lblSageCompany.Text)
         StringAssert.StartsWith("Please ensure that the Tax and Currency codes do not differ", strBoxes.Single)
     End Sub

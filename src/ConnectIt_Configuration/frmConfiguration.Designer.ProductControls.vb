@@ -34,14 +34,14 @@ Partial Class frmConfiguration
     Friend WithEvents chkCustWizardLoadCurrency As System.Windows.Forms.CheckBox
     Friend WithEvents chkCustWizardLoadTaxCode As System.Windows.Forms.CheckBox
     Friend WithEvents lblCustVatRefField As System.Windows.Forms.Label
-    Friend WithEvents CustVatRefField As System.Windows.Forms.ComboBox
+    Friend WithEvents cboCustVatRefField As System.Windows.Forms.ComboBox
     Friend WithEvents chkCustVatRefInQW As System.Windows.Forms.CheckBox
     Friend WithEvents cboZeroRatedTaxCode As System.Windows.Forms.ComboBox
     Friend WithEvents lblZeroRatedTaxCode As System.Windows.Forms.Label
     Friend WithEvents cboEuroTaxCode As System.Windows.Forms.ComboBox
     Friend WithEvents lblEuroTaxCode As System.Windows.Forms.Label
     Friend WithEvents chkEnableEuroTaxCode As System.Windows.Forms.CheckBox
-    Friend WithEvents cboSageCompanyUserSelect As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSageCompanyUserSelect As System.Windows.Forms.CheckBox
     Friend WithEvents tabpDocumentSageDef As System.Windows.Forms.TabPage
     Friend WithEvents grpDocumentSageDefaultsGeneral As System.Windows.Forms.GroupBox
     Friend WithEvents txtSageGenDefaultCurrency As System.Windows.Forms.TextBox

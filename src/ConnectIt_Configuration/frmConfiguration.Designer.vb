@@ -11,7 +11,7 @@ Partial Class frmConfiguration
         Me.tabConfiguration = New System.Windows.Forms.TabControl()
         Me.tabpSage = New System.Windows.Forms.TabPage()
         Me.grpSage = New System.Windows.Forms.GroupBox()
-        Me.cboSageCompanyUserSelect = New System.Windows.Forms.CheckBox()
+        Me.chkSageCompanyUserSelect = New System.Windows.Forms.CheckBox()
         Me.txtSageCompany = New System.Windows.Forms.TextBox()
         Me.lblSageCompany = New System.Windows.Forms.Label()
         Me.cboSageVersion = New System.Windows.Forms.ComboBox()
@@ -43,7 +43,7 @@ Partial Class frmConfiguration
         Me.lblEuroTaxCode = New System.Windows.Forms.Label()
         Me.chkEnableEuroTaxCode = New System.Windows.Forms.CheckBox()
         Me.lblCustVatRefField = New System.Windows.Forms.Label()
-        Me.CustVatRefField = New System.Windows.Forms.ComboBox()
+        Me.cboCustVatRefField = New System.Windows.Forms.ComboBox()
         Me.chkCustVatRefInQW = New System.Windows.Forms.CheckBox()
         Me.chkCustWizardLoadTaxCode = New System.Windows.Forms.CheckBox()
         Me.chkCustWizardLoadCurrency = New System.Windows.Forms.CheckBox()
@@ -490,7 +490,7 @@ Partial Class frmConfiguration
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.grpSage.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.grpSage.Controls.Add(Me.cboSageCompanyUserSelect)
+        Me.grpSage.Controls.Add(Me.chkSageCompanyUserSelect)
         Me.grpSage.Controls.Add(Me.txtSageCompany)
         Me.grpSage.Controls.Add(Me.lblSageCompany)
         Me.grpSage.Controls.Add(Me.cboSageVersion)
@@ -503,21 +503,21 @@ Partial Class frmConfiguration
         Me.grpSage.TabStop = False
         Me.grpSage.Text = "Sage Logon Settings"
         '
-        'cboSageCompanyUserSelect
+        'chkSageCompanyUserSelect
         '
-        Me.cboSageCompanyUserSelect.AutoSize = True
-        Me.cboSageCompanyUserSelect.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.cboSageCompanyUserSelect.Checked = True
-        Me.cboSageCompanyUserSelect.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.cboSageCompanyUserSelect.Location = New System.Drawing.Point(261, 54)
-        Me.cboSageCompanyUserSelect.Name = "cboSageCompanyUserSelect"
-        Me.cboSageCompanyUserSelect.Size = New System.Drawing.Size(256, 17)
-        Me.cboSageCompanyUserSelect.TabIndex = 13
-        Me.cboSageCompanyUserSelect.Tag = "SageCompanyUserSelect,Boolean,False"
-        Me.cboSageCompanyUserSelect.Text = "Allow User to Select Company For Each Transfer"
-        Me.tip.SetToolTip(Me.cboSageCompanyUserSelect, "Tick this box if your QuoteWerks has been re-hosted to SQL Server, MSDE or SQL Ex" &
+        Me.chkSageCompanyUserSelect.AutoSize = True
+        Me.chkSageCompanyUserSelect.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.chkSageCompanyUserSelect.Checked = True
+        Me.chkSageCompanyUserSelect.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.chkSageCompanyUserSelect.Location = New System.Drawing.Point(261, 54)
+        Me.chkSageCompanyUserSelect.Name = "chkSageCompanyUserSelect"
+        Me.chkSageCompanyUserSelect.Size = New System.Drawing.Size(256, 17)
+        Me.chkSageCompanyUserSelect.TabIndex = 13
+        Me.chkSageCompanyUserSelect.Tag = "SageCompanyUserSelect,Boolean,False"
+        Me.chkSageCompanyUserSelect.Text = "Allow User to Select Company For Each Transfer"
+        Me.tip.SetToolTip(Me.chkSageCompanyUserSelect, "Tick this box if your QuoteWerks has been re-hosted to SQL Server, MSDE or SQL Ex" &
         "press")
-        Me.cboSageCompanyUserSelect.UseVisualStyleBackColor = True
+        Me.chkSageCompanyUserSelect.UseVisualStyleBackColor = True
         '
         'txtSageCompany
         '
@@ -759,7 +759,7 @@ Partial Class frmConfiguration
         Me.grpCustomers.Controls.Add(Me.lblEuroTaxCode)
         Me.grpCustomers.Controls.Add(Me.chkEnableEuroTaxCode)
         Me.grpCustomers.Controls.Add(Me.lblCustVatRefField)
-        Me.grpCustomers.Controls.Add(Me.CustVatRefField)
+        Me.grpCustomers.Controls.Add(Me.cboCustVatRefField)
         Me.grpCustomers.Controls.Add(Me.chkCustVatRefInQW)
         Me.grpCustomers.Controls.Add(Me.chkCustWizardLoadTaxCode)
         Me.grpCustomers.Controls.Add(Me.chkCustWizardLoadCurrency)
@@ -856,16 +856,16 @@ Partial Class frmConfiguration
         Me.lblCustVatRefField.TabIndex = 32
         Me.lblCustVatRefField.Text = "VAT No. Reference field"
         '
-        'CustVatRefField
+        'cboCustVatRefField
         '
-        Me.CustVatRefField.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.CustVatRefField.FormattingEnabled = True
-        Me.CustVatRefField.Items.AddRange(New Object() {"CustomNumber01", "CustomNumber02", "CustomText01", "CustomText02", "CustomText03", "CustomText04", "CustomText05", "CustomText06", "CustomText07", "CustomText08", "CustomText09", "CustomText10", "CustomText11", "CustomText12", "CustomText13", "CustomText14", "CustomText15", "CustomText16", "CustomText17", "CustomText18", "CustomText19", "CustomText20", "CustomText21", "CustomText22", "CustomText23", "CustomText24", "SoldToCompany", "SoldToContact", "SoldToTitle", "SoldToAddress1", "SoldToAddress2", "SoldToAddress3", "SoldToCity", "SoldToState", "SoldToPostalCode", "SoldToCountry", "SoldToEmail", "SoldToPhone", "SoldToPhoneExt", "SoldToFax", "SoldToFaxExt", "SoldToMobile", "ShipToCompany", "ShipToContact", "ShipToTitle", "ShipToAddress1", "ShipToAddress2", "ShipToAddress3", "ShipToCity", "ShipToState", "ShipToPostalCode", "ShipToCountry", "ShipToEmail", "ShipToPhone", "ShipToPhoneExt", "ShipToFax", "ShipToFaxExt", "ShipToMobile", "BillToCompany", "BillToContact", "BillToTitle", "BillToAddress1", "BillToAddress2", "BillToAddress3", "BillToCity", "BillToState", "BillToPostalCode", "BillToCountry", "BillToEmail", "BillToPhone", "BillToPhoneExt", "BillToFax", "BillToFaxExt", "BillToMobile"})
-        Me.CustVatRefField.Location = New System.Drawing.Point(441, 111)
-        Me.CustVatRefField.Name = "CustVatRefField"
-        Me.CustVatRefField.Size = New System.Drawing.Size(159, 21)
-        Me.CustVatRefField.TabIndex = 31
-        Me.CustVatRefField.Tag = "VatNoRefField,String,"
+        Me.cboCustVatRefField.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboCustVatRefField.FormattingEnabled = True
+        Me.cboCustVatRefField.Items.AddRange(New Object() {"CustomNumber01", "CustomNumber02", "CustomText01", "CustomText02", "CustomText03", "CustomText04", "CustomText05", "CustomText06", "CustomText07", "CustomText08", "CustomText09", "CustomText10", "CustomText11", "CustomText12", "CustomText13", "CustomText14", "CustomText15", "CustomText16", "CustomText17", "CustomText18", "CustomText19", "CustomText20", "CustomText21", "CustomText22", "CustomText23", "CustomText24", "SoldToCompany", "SoldToContact", "SoldToTitle", "SoldToAddress1", "SoldToAddress2", "SoldToAddress3", "SoldToCity", "SoldToState", "SoldToPostalCode", "SoldToCountry", "SoldToEmail", "SoldToPhone", "SoldToPhoneExt", "SoldToFax", "SoldToFaxExt", "SoldToMobile", "ShipToCompany", "ShipToContact", "ShipToTitle", "ShipToAddress1", "ShipToAddress2", "ShipToAddress3", "ShipToCity", "ShipToState", "ShipToPostalCode", "ShipToCountry", "ShipToEmail", "ShipToPhone", "ShipToPhoneExt", "ShipToFax", "ShipToFaxExt", "ShipToMobile", "BillToCompany", "BillToContact", "BillToTitle", "BillToAddress1", "BillToAddress2", "BillToAddress3", "BillToCity", "BillToState", "BillToPostalCode", "BillToCountry", "BillToEmail", "BillToPhone", "BillToPhoneExt", "BillToFax", "BillToFaxExt", "BillToMobile"})
+        Me.cboCustVatRefField.Location = New System.Drawing.Point(441, 111)
+        Me.cboCustVatRefField.Name = "cboCustVatRefField"
+        Me.cboCustVatRefField.Size = New System.Drawing.Size(159, 21)
+        Me.cboCustVatRefField.TabIndex = 31
+        Me.cboCustVatRefField.Tag = "VatNoRefField,String,"
         '
         'chkCustVatRefInQW
         '

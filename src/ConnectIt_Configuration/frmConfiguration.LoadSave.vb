@@ -318,7 +318,7 @@ Partial Public Class frmConfiguration
         'Sets the visibility states of the various text boxes depending on the values of the checkboxes
 
         If pblnConfigLoaded = True Then
-            If cboSageCompanyUserSelect.Checked Then
+            If chkSageCompanyUserSelect.Checked Then
                 lblSageCompany.Text = "Default Company"
             Else
                 lblSageCompany.Text = "Company"
@@ -487,13 +487,13 @@ Partial Public Class frmConfiguration
             ' This block runs after the chkEnableEuroTaxCode block above. With chkCustVatRefInQW
             ' ticked, the tax combos keep the state that block gives them.
             If chkCustVatRefInQW.Checked Then
-                CustVatRefField.Enabled = True
+                cboCustVatRefField.Enabled = True
                 chkCustWizardLoadTaxCode.Enabled = True
                 chkEnableEuroTaxCode.Enabled = True
                 cboEuroTaxCode.Enabled = chkEnableEuroTaxCode.Checked And pblnTaxLoaded
                 cboZeroRatedTaxCode.Enabled = chkEnableEuroTaxCode.Checked And pblnTaxLoaded
             Else
-                CustVatRefField.Enabled = False
+                cboCustVatRefField.Enabled = False
                 chkCustWizardLoadTaxCode.Enabled = False
                 ' chkEnableEuroTaxCode is not in the CheckedChanged list, so clearing it here does
                 ' not start another pass.
@@ -578,10 +578,10 @@ Partial Public Class frmConfiguration
 
 
     ''' <summary>
-    ''' Despite its name, this handles LostFocus. The tax codes are reloaded once when the company
-    ''' box is left, not on each keystroke, so Sage is not connected to per character.
+    ''' The tax codes are reloaded once when the company box is left, not on each keystroke, so Sage
+    ''' is not connected to per character.
     ''' </summary>
-    Private Sub txtSageCompany_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSageCompany.LostFocus
+    Private Sub txtSageCompany_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSageCompany.LostFocus
         If pblnConfigLoaded Then LoadTaxDropDowns()
     End Sub
 
@@ -625,19 +625,19 @@ Partial Public Class frmConfiguration
     End Sub
 
     ''' <summary>
-    ''' Ticking the box always resets CustVatRefField to its first entry, replacing any earlier
+    ''' Ticking the box always resets cboCustVatRefField to its first entry, replacing any earlier
     ''' choice. The combo needs at least one item. Clearing the box also clears
     ''' chkEnableEuroTaxCode.
     ''' </summary>
     Private Sub chkCustVatRefInQW_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkCustVatRefInQW.CheckedChanged
         If pblnConfigLoaded Then
             If chkCustVatRefInQW.Checked Then
-                Me.CustVatRefField.Enabled = True
-                Me.CustVatRefField.SelectedIndex = 0
+                Me.cboCustVatRefField.Enabled = True
+                Me.cboCustVatRefField.SelectedIndex = 0
                 Me.chkEnableEuroTaxCode.Enabled = True
             Else
-                Me.CustVatRefField.Enabled = False
-                Me.CustVatRefField.SelectedIndex = -1
+                Me.cboCustVatRefField.Enabled = False
+                Me.cboCustVatRefField.SelectedIndex = -1
                 Me.chkEnableEuroTaxCode.Enabled = False
                 Me.chkEnableEuroTaxCode.Checked = False
             End If

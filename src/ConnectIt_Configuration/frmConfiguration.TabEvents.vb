@@ -42,12 +42,12 @@ Partial Class frmConfiguration
     End Sub
 
 
-    Private Sub cboSageCompanyUserSelect_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboSageCompanyUserSelect.CheckedChanged
+    Private Sub chkSageCompanyUserSelect_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkSageCompanyUserSelect.CheckedChanged
         ' Control states are refreshed even during loading. The warning is only shown when the
         ' user changes the box after loading.
         SetControlStates()
         If pblnConfigLoaded = True Then
-            If cboSageCompanyUserSelect.Checked = True Then
+            If chkSageCompanyUserSelect.Checked = True Then
                 pobjUM.InformationMessage("Please ensure that the Tax and Currency codes do not differ across company files as this could cause issues with tax and pricing calculation.")
             End If
         End If
@@ -134,16 +134,16 @@ Partial Class frmConfiguration
 
     Private Sub btnTestSageConnection_Click(sender As Object, e As EventArgs) Handles btnTestSageConnection.Click
 
-        Dim objT As hit.Sage200.Connection
+        Dim objConnection As hit.Sage200.Connection
 
         Try
             Cursor = Cursors.WaitCursor
 
 
-            objT = New hit.Sage200.Connection(System.Environment.UserDomainName & "\" & System.Environment.UserName, Me.txtSageCompany.Text)
-            If objT.Connect(True) Then
+            objConnection = New hit.Sage200.Connection(System.Environment.UserDomainName & "\" & System.Environment.UserName, Me.txtSageCompany.Text)
+            If objConnection.Connect(True) Then
                 pobjUM.InformationMessage("Logon Information Tested OK!")
-                objT.Disconnect()
+                objConnection.Disconnect()
             End If
             ' The tax lists are reloaded even if Connect returned False. Any exception it throws
             ' is reported as a logon failure.

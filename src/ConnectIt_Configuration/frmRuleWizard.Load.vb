@@ -28,7 +28,7 @@ Partial Public Class frmRuleWizard
     ''' Lists must be bound before the rule is loaded, because SelectedValue only matches rows
     ''' already in a combo's data source.
     ''' </summary>
-    Private Sub frmProductWizard_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmRuleWizard_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim objSplash As Splash = Nothing
         Try
             objSplash = New Splash

@@ -25,7 +25,7 @@ Partial Public Class frmRuleWizard
     ''' Closing always reopens frmConfiguration unless the user cancels. Saving the rule uses Hide,
     ''' which does not raise FormClosing, so no confirmation appears on that path.
     ''' </summary>
-    Private Sub frmProductWizard_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub frmRuleWizard_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If Me.pblnShowCloseMsg Then
             Dim blnEmpty As Boolean
             ' This is True once the user is past the General step. Only then is the warning about
