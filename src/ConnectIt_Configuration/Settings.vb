@@ -15,8 +15,7 @@ Public Class Settings
 
     ''' <summary>
     ''' Positions within a control's Tag, which is split on commas as
-    ''' OptionName,DataType,DefaultValue. GetOptions and SetOptions index the same layout with 0, 1
-    ''' and 2, so the two must agree.
+    ''' OptionName,DataType,DefaultValue. GetOptions and SetOptions both index it with these.
     ''' </summary>
     Private Const pcTagSplitOptionName As Integer = 0
     Private Const pcTagSplitDataType As Integer = 1
@@ -1223,8 +1222,7 @@ Public Class Settings
     End Property
     ''' <summary>
     ''' Upper bound shared by all fifteen override arrays below and by the override loop in
-    ''' GetSettingsInfo, which writes the limit 4 as a literal. Changing this constant without that
-    ''' loop leaves new slots unread, or, if lowered, makes the loop index past the arrays.
+    ''' GetSettingsInfo.
     ''' </summary>
     Private Const pcintNumOverrideFields As Integer = 4
 
@@ -2338,10 +2336,8 @@ Public Class Settings
         If dv.Count > 0 Then m_SupplierWizardLoadDepartment = CBool(dv.Item(0).Item("OptionValue").ToString)
 
         ' Index 0 reads the options ending 01 and index 4 those ending 05, because (index +
-        ' 1).ToString("00") pads to two digits. The limit 4 has to equal pcintNumOverrideFields. A
-        ' higher limit throws IndexOutOfRangeException on the arrays, and a lower one leaves slots
-        ' unread.
-        For index As Integer = 0 To 4
+        ' 1).ToString("00") pads to two digits.
+        For index As Integer = 0 To pcintNumOverrideFields
 
             dv = dsConfig.Tables("ConfigValues").DefaultView
             dv.RowFilter = "OptionName='OverrideHeaderFieldPurchase" & (index + 1).ToString("00") & "'"
@@ -2635,8 +2631,8 @@ Public Class Settings
                     ' before it.
                     Dim sBits() As String = Split(ctl.Tag, ",")
 
-                    If (ValidateValue(sBits(1), sValue)) Then
-                        If Not SetOption(sBits(0), sValue) Then SetOptions = False
+                    If (ValidateValue(sBits(pcTagSplitDataType), sValue)) Then
+                        If Not SetOption(sBits(pcTagSplitOptionName), sValue) Then SetOptions = False
                     End If
 
                 End If
@@ -2667,14 +2663,14 @@ Public Class Settings
                 If Not (String.IsNullOrEmpty(ctl.Tag)) Then
 
                     ' Same OptionName,DataType,DefaultValue layout as SetOptions. A tag needs all
-                    ' three parts here, since sBits(2) is read whenever validation fails.
+                    ' three parts here, since the default value is read whenever validation fails.
                     Dim sBits() As String = Split(ctl.Tag, ",")
 
                     ' A missing option comes back as an empty string. For a String tag that passes
                     ' ValidateValue, so the control is cleared rather than given the tag default.
                     ' For other types the empty value fails validation and the default is used.
-                    Dim sValue As String = GetOption(sBits(0))
-                    Dim sType As String = sBits(1)
+                    Dim sValue As String = GetOption(sBits(pcTagSplitOptionName))
+                    Dim sType As String = sBits(pcTagSplitDataType)
 
                     Select Case ctl.GetType.Name
                         Case "CheckBox", "RadioButton"
@@ -2682,13 +2678,13 @@ Public Class Settings
                                 ' The tag default goes through Boolean.Parse, so it must read True
                                 ' or False. A stored value goes through CBool, which also takes
                                 ' numbers, so a stored 0 loads as unchecked and 1 as checked.
-                                ctl.Checked = Boolean.Parse(sBits(2))
+                                ctl.Checked = Boolean.Parse(sBits(pcTagSplitDefaultValue))
                             Else
                                 ctl.Checked = CBool(sValue)
                             End If
                         Case "ComboBox", "Label", "TextBox"
                             If Not (ValidateValue(sType, sValue)) Then
-                                ctl.Text = sBits(2)
+                                ctl.Text = sBits(pcTagSplitDefaultValue)
                             Else
                                 ctl.Text = sValue
                             End If
@@ -2698,7 +2694,7 @@ Public Class Settings
                                 ' stored value is converted to Decimal on assignment, and a value
                                 ' outside the control's Minimum and Maximum throws
                                 ' ArgumentOutOfRangeException.
-                                ctl.Value = Integer.Parse(sBits(2))
+                                ctl.Value = Integer.Parse(sBits(pcTagSplitDefaultValue))
                             Else
                                 ctl.Value = sValue
                             End If

@@ -187,9 +187,9 @@ Partial Class frmConfiguration
         ' Split on an empty string returns one element, so an empty box counts as 1 value. For
         ' example, "A|B|" counts 3 because of the trailing empty entry. The fields, values and
         ' blanks lists must all have the same count to pass.
-        intIntegrationFields = Me.txtSalesOverrideHeaderFields.Text.Split("|"c).GetUpperBound(0) + 1
-        intDefaultValues = Me.txtSalesOverrideHeaderValues.Text.Split("|"c).GetUpperBound(0) + 1
-        intHardBlank = Me.txtSalesOverrideHeaderBlanks.Text.Split("|"c).GetUpperBound(0) + 1
+        intIntegrationFields = Me.txtSalesOverrideHeaderFields.Text.Split(pcstrSplitCharacter).GetUpperBound(0) + 1
+        intDefaultValues = Me.txtSalesOverrideHeaderValues.Text.Split(pcstrSplitCharacter).GetUpperBound(0) + 1
+        intHardBlank = Me.txtSalesOverrideHeaderBlanks.Text.Split(pcstrSplitCharacter).GetUpperBound(0) + 1
 
         If (intIntegrationFields <> intDefaultValues) Or (intIntegrationFields <> intHardBlank) Then
             pobjUM.ErrorMessage("The number of pipe-separated values in each option do not match. This may cause errors or unexpected results when running the ConnectIt utility. Please correct the inconsistency and try again." & vbCrLf & vbCrLf & _
@@ -209,9 +209,9 @@ Partial Class frmConfiguration
 
         ' The same rule as the header check applies here: fields, values and blanks must have
         ' equal counts, and an empty box counts as 1.
-        intIntegrationFields = Me.txtSalesOverrideItemFields.Text.Split("|"c).GetUpperBound(0) + 1
-        intDefaultValues = Me.txtSalesOverrideItemValues.Text.Split("|"c).GetUpperBound(0) + 1
-        intHardBlank = Me.txtSalesOverrideItemBlanks.Text.Split("|"c).GetUpperBound(0) + 1
+        intIntegrationFields = Me.txtSalesOverrideItemFields.Text.Split(pcstrSplitCharacter).GetUpperBound(0) + 1
+        intDefaultValues = Me.txtSalesOverrideItemValues.Text.Split(pcstrSplitCharacter).GetUpperBound(0) + 1
+        intHardBlank = Me.txtSalesOverrideItemBlanks.Text.Split(pcstrSplitCharacter).GetUpperBound(0) + 1
 
         If (intIntegrationFields <> intDefaultValues) Or (intIntegrationFields <> intHardBlank) Then
             pobjUM.ErrorMessage("The number of pipe-separated values in each option do not match. This may cause errors or unexpected results when running the ConnectIt utility. Please correct the inconsistency and try again." & vbCrLf & vbCrLf & _
@@ -231,9 +231,9 @@ Partial Class frmConfiguration
 
 
         ' The same three-way count check applies to the purchase header lists.
-        intIntegrationFields = Me.txtPurchaseOverrideHeaderFields.Text.Split("|"c).GetUpperBound(0) + 1
-        intDefaultValues = Me.txtPurchaseOverrideHeaderValues.Text.Split("|"c).GetUpperBound(0) + 1
-        intHardBlank = Me.txtPurchaseOverrideHeaderBlanks.Text.Split("|"c).GetUpperBound(0) + 1
+        intIntegrationFields = Me.txtPurchaseOverrideHeaderFields.Text.Split(pcstrSplitCharacter).GetUpperBound(0) + 1
+        intDefaultValues = Me.txtPurchaseOverrideHeaderValues.Text.Split(pcstrSplitCharacter).GetUpperBound(0) + 1
+        intHardBlank = Me.txtPurchaseOverrideHeaderBlanks.Text.Split(pcstrSplitCharacter).GetUpperBound(0) + 1
 
         If (intIntegrationFields <> intDefaultValues) Or (intIntegrationFields <> intHardBlank) Then
             pobjUM.ErrorMessage("The number of pipe-separated values in each option do not match. This may cause errors or unexpected results when running the ConnectIt utility. Please correct the inconsistency and try again." & vbCrLf & vbCrLf & _
@@ -252,9 +252,9 @@ Partial Class frmConfiguration
         Dim intHardBlank As Integer
 
         ' The same three-way count check applies to the purchase item lists.
-        intIntegrationFields = Me.txtPurchaseOverrideItemFields.Text.Split("|"c).GetUpperBound(0) + 1
-        intDefaultValues = Me.txtPurchaseOverrideItemValues.Text.Split("|"c).GetUpperBound(0) + 1
-        intHardBlank = Me.txtPurchaseOverrideItemBlanks.Text.Split("|"c).GetUpperBound(0) + 1
+        intIntegrationFields = Me.txtPurchaseOverrideItemFields.Text.Split(pcstrSplitCharacter).GetUpperBound(0) + 1
+        intDefaultValues = Me.txtPurchaseOverrideItemValues.Text.Split(pcstrSplitCharacter).GetUpperBound(0) + 1
+        intHardBlank = Me.txtPurchaseOverrideItemBlanks.Text.Split(pcstrSplitCharacter).GetUpperBound(0) + 1
 
         If (intIntegrationFields <> intDefaultValues) Or (intIntegrationFields <> intHardBlank) Then
             pobjUM.ErrorMessage("The number of pipe-separated values in each option do not match. This may cause errors or unexpected results when running the ConnectIt utility. Please correct the inconsistency and try again." & vbCrLf & vbCrLf & _
@@ -273,8 +273,8 @@ Partial Class frmConfiguration
 
         ' Wizard overrides have no blanks list, so only the fields and values counts are compared.
         ' An empty box still counts as 1.
-        intWizardFields = Me.txtWizardOverrideFieldsCust.Text.Split("|"c).GetUpperBound(0) + 1
-        intWizardValues = Me.txtWizardOverrideValuesCust.Text.Split("|"c).GetUpperBound(0) + 1
+        intWizardFields = Me.txtWizardOverrideFieldsCust.Text.Split(pcstrSplitCharacter).GetUpperBound(0) + 1
+        intWizardValues = Me.txtWizardOverrideValuesCust.Text.Split(pcstrSplitCharacter).GetUpperBound(0) + 1
 
         If intWizardFields <> intWizardValues Then
             pobjUM.ErrorMessage("The number of pipe-separated values in each option do not match. This may cause errors or unexpected results when running ConnectIt. Please correct the inconsistency and try again." & vbCrLf & vbCrLf & _
@@ -290,8 +290,8 @@ Partial Class frmConfiguration
         Dim intWizardFields As Integer
         Dim intWizardValues As Integer
 
-        intWizardFields = Me.txtWizardOverrideFieldsSupp.Text.Split("|"c).GetUpperBound(0) + 1
-        intWizardValues = Me.txtWizardOverrideValuesSupp.Text.Split("|"c).GetUpperBound(0) + 1
+        intWizardFields = Me.txtWizardOverrideFieldsSupp.Text.Split(pcstrSplitCharacter).GetUpperBound(0) + 1
+        intWizardValues = Me.txtWizardOverrideValuesSupp.Text.Split(pcstrSplitCharacter).GetUpperBound(0) + 1
 
         If intWizardFields <> intWizardValues Then
             pobjUM.ErrorMessage("The number of pipe-separated values in each option do not match. This may cause errors or unexpected results when running ConnectIt. Please correct the inconsistency and try again." & vbCrLf & vbCrLf & _
@@ -307,8 +307,8 @@ Partial Class frmConfiguration
         Dim intWizardFields As Integer
         Dim intWizardValues As Integer
 
-        intWizardFields = Me.txtWizardOverrideFieldsProd.Text.Split("|"c).GetUpperBound(0) + 1
-        intWizardValues = Me.txtWizardOverrideValuesProd.Text.Split("|"c).GetUpperBound(0) + 1
+        intWizardFields = Me.txtWizardOverrideFieldsProd.Text.Split(pcstrSplitCharacter).GetUpperBound(0) + 1
+        intWizardValues = Me.txtWizardOverrideValuesProd.Text.Split(pcstrSplitCharacter).GetUpperBound(0) + 1
 
         If intWizardFields <> intWizardValues Then
             pobjUM.ErrorMessage("The number of pipe-separated values in each option do not match. This may cause errors or unexpected results when running ConnectIt. Please correct the inconsistency and try again." & vbCrLf & vbCrLf & _
