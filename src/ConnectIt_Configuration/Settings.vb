@@ -1790,7 +1790,7 @@ Public Class Settings
             Throw New System.ApplicationException("An error occurred while getting the configuration settings from the file '" & filePath & "'." & vbNewLine & vbNewLine & "File not found")
         End If
 
-        Dim dv As New DataView
+        Dim dv As DataView
 
         ' Each lookup below repeats three steps on the table's shared DefaultView: take the view,
         ' set RowFilter, and read the first row only when one matched. The filter has to be set
@@ -2519,7 +2519,7 @@ Public Class Settings
 
             GetOption = ""
 
-            Dim dv As New DataView
+            Dim dv As DataView
 
             dv = m_ds.Tables("ConfigValues").DefaultView
             dv.RowFilter = "OptionName='" & OptionName & "'"
@@ -2547,7 +2547,7 @@ Public Class Settings
 
             SetOption = False
 
-            Dim dv As New DataView
+            Dim dv As DataView
             dv = m_ds.Tables("ConfigValues").DefaultView
             dv.RowFilter = "OptionName='" & OptionName & "'"
             If dv.Count > 0 Then

@@ -20,11 +20,7 @@ Public Class UserMessaging
     ''' Returns Yes or No; with no default style given, Yes is the default button.
     ''' </summary>
     Public Function YesNoMessage(ByRef msg As String) As MsgBoxResult
-        Dim answer As MsgBoxResult
-
-        answer = MsgBox(msg, MsgBoxStyle.YesNo Or MsgBoxStyle.Question, My.Application.Info.ProductName)
-
-        Return answer
+        Return MsgBox(msg, MsgBoxStyle.YesNo Or MsgBoxStyle.Question, My.Application.Info.ProductName)
     End Function
 
     ''' <summary>
@@ -32,11 +28,7 @@ Public Class UserMessaging
     ''' YesNo or Question would sum into a different style.
     ''' </summary>
     Public Function YesNoMessage(ByRef msg As String, ByRef defaultButton As MsgBoxStyle) As MsgBoxResult
-        Dim answer As MsgBoxResult
-
-        answer = MsgBox(msg, MsgBoxStyle.YesNo + MsgBoxStyle.Question + defaultButton, My.Application.Info.ProductName)
-
-        Return answer
+        Return MsgBox(msg, MsgBoxStyle.YesNo + MsgBoxStyle.Question + defaultButton, My.Application.Info.ProductName)
     End Function
 
 #End Region

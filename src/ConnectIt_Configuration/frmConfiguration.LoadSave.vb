@@ -29,10 +29,10 @@ Partial Public Class frmConfiguration
 
 
             'Load the settings from the XML File
-            pobjConfigMain = New Settings(IIf(String.IsNullOrEmpty(ConfigurationManager.AppSettings("ConfigFileNameMain")), My.Application.Info.DirectoryPath & "\cit_main.xml", ConfigurationManager.AppSettings("ConfigFileNameMain")).ToString, True)
+            pobjConfigMain = New Settings(If(String.IsNullOrEmpty(ConfigurationManager.AppSettings("ConfigFileNameMain")), My.Application.Info.DirectoryPath & "\cit_main.xml", ConfigurationManager.AppSettings("ConfigFileNameMain")), True)
             ' For both files, a missing or empty app setting falls back to a file of that name in
             ' the program's folder.
-            pobjConfigDoc = New Settings(IIf(String.IsNullOrEmpty(ConfigurationManager.AppSettings("ConfigFileNameDoc")), My.Application.Info.DirectoryPath & "\cit_doc.xml", ConfigurationManager.AppSettings("ConfigFileNameDoc")).ToString, True)
+            pobjConfigDoc = New Settings(If(String.IsNullOrEmpty(ConfigurationManager.AppSettings("ConfigFileNameDoc")), My.Application.Info.DirectoryPath & "\cit_doc.xml", ConfigurationManager.AppSettings("ConfigFileNameDoc")), True)
 
             'SETTINGS
             'Sage

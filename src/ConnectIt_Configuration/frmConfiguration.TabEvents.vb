@@ -322,7 +322,6 @@ Partial Class frmConfiguration
 
     Private Sub btnChargeFilteringCheck_Click(sender As Object, e As EventArgs) Handles btnChargeFilteringCheck.Click
         Dim ChargeList As String
-        Dim Response As String
 
         ' Both the list and its separator must be non-empty. Replace with an empty separator would
         ' not split anything.
@@ -332,15 +331,12 @@ Partial Class frmConfiguration
                 ' example, "P1;P2" with separator ";" is shown as "P1," on one line and "P2." on
                 ' the next, with a full stop added at the end.
                 ChargeList = Replace(txtChargeFilteringList.Text, txtChargeFilteringListSeparator.Text, "," & vbCrLf)
-                Response = "The following Manufacturer Part Numbers will be converted to additional charges: " & vbCrLf & ChargeList & "."
-                pobjUM.InformationMessage(Response)
+                pobjUM.InformationMessage("The following Manufacturer Part Numbers will be converted to additional charges: " & vbCrLf & ChargeList & ".")
             Else
-                Response = "Filter check error: No separator entered."
-                pobjUM.ErrorMessage(Response)
+                pobjUM.ErrorMessage("Filter check error: No separator entered.")
             End If
         Else
-            Response = "Filter check error: No Manufacturer Part Numbers entered."
-            pobjUM.ErrorMessage(Response)
+            pobjUM.ErrorMessage("Filter check error: No Manufacturer Part Numbers entered.")
         End If
 
     End Sub
@@ -362,7 +358,7 @@ Partial Class frmConfiguration
         ' second one, after counting, states how many documents match. An empty value is shown as
         ' [Blank] in this prompt but is still passed as an empty string to the count and delete
         ' calls.
-        If pobjUM.YesNoMessage("You are about to delete all Sage 200 " & Me.cboDeleteDocumentType.Text & " Document(s) with " & Me.cboDeleteDocumentField.Text & " '" & IIf(String.Compare(Me.txtDeleteDocumentValue.Text, String.Empty) = 0, "[Blank]", Me.txtDeleteDocumentValue.Text).ToString & "'." & vbCrLf & vbCrLf & "Do you want to continue?") = MsgBoxResult.Yes Then
+        If pobjUM.YesNoMessage("You are about to delete all Sage 200 " & Me.cboDeleteDocumentType.Text & " Document(s) with " & Me.cboDeleteDocumentField.Text & " '" & If(String.Compare(Me.txtDeleteDocumentValue.Text, String.Empty) = 0, "[Blank]", Me.txtDeleteDocumentValue.Text) & "'." & vbCrLf & vbCrLf & "Do you want to continue?") = MsgBoxResult.Yes Then
 
             Dim blnConnected As Boolean
             Dim intCount As Integer
@@ -379,7 +375,7 @@ Partial Class frmConfiguration
 
                 ' The type is matched on the exact combo text. Any other text only shows an error,
                 ' so nothing is counted or deleted.
-                Select Case CStr(Me.cboDeleteDocumentType.Text)
+                Select Case Me.cboDeleteDocumentType.Text
                 Case "Purchase Order"
                     ' The count is taken before deleting, using the same field, value and "="
                     ' operator as the delete call, so the second prompt reflects what the delete
