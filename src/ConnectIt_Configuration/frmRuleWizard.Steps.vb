@@ -12,7 +12,6 @@ Partial Public Class frmRuleWizard
 
 #Region "   Objects   "
 
-    Private pobjUM As hit.Shared.Response.UserMessaging
 #End Region 'Objects
 
 #Region "   Controls   "
