@@ -4,8 +4,6 @@ Namespace ConnectIt_Configuration
 Partial Public Class frmConfiguration
     Inherits System.Windows.Forms.Form
 
-    'Required by the Windows Form Designer
-
     Private pblnDisplayGridError As Boolean = True
     Private pobjUM As UserMessaging = New UserMessaging
     Private pobjFunc As Functions = New Functions
