@@ -1,4 +1,4 @@
-namespace ConnectIT_Configuration
+namespace ConnectIt_Configuration
 {
     using System.Diagnostics;
     using System.Windows.Forms;

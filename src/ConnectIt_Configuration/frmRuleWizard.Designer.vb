@@ -1,4 +1,4 @@
-Namespace ConnectIT_Configuration
+Namespace ConnectIt_Configuration
 Partial Class frmRuleWizard
     Inherits System.Windows.Forms.Form
 

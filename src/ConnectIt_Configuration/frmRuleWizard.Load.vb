@@ -1,6 +1,6 @@
 Option Explicit On
 Imports hit.Shared
-Namespace ConnectIT_Configuration
+Namespace ConnectIt_Configuration
 Partial Public Class frmRuleWizard
     Inherits System.Windows.Forms.Form
 

@@ -2,7 +2,7 @@ Imports hit.ConnectIT
 Imports hit.Shared
 
 
-Namespace ConnectIT_Configuration
+Namespace ConnectIt_Configuration
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class frmRuleWizard
     Inherits System.Windows.Forms.Form
