@@ -141,7 +141,7 @@ Partial Public Class frmRuleWizard
 
                     txtName.Text = CType(pdrRule.Item("Name"), String)
                     'Setup Headers
-                    strSplit = Split(CType(pdrRule("DocumentType"), String), "|")
+                    strSplit = Split(CType(pdrRule("DocumentType"), String), pcstrSeparator)
                     ' Types are stored pipe-separated; "A|B" gives an upper bound of 1, so the
                     ' first two are selected and the third combo is enabled; a single value
                     ' enables only the second.
@@ -159,7 +159,7 @@ Partial Public Class frmRuleWizard
                     End If
                     ' strSplit is reused from here on, so later checks on its bounds refer to the
                     ' status parts, not the type parts.
-                    strSplit = Split(CType(pdrRule("DocumentStatus"), String), "|")
+                    strSplit = Split(CType(pdrRule("DocumentStatus"), String), pcstrSeparator)
                     If strSplit.GetUpperBound(0) >= 1 Then
                         ' Single quotes are doubled because the value goes into a DataTable.Select
                         ' filter expression inside quotes; a raw quote would break the filter.
@@ -227,7 +227,7 @@ Partial Public Class frmRuleWizard
                     ' AndDocumentField is stored as "field|macro|value", for example "A|B|5"; all
                     ' three parts must be present or indexing strSplit(1) or strSplit(2) throws.
                     If Not String.IsNullOrEmpty(CType(pdrRule("AndDocumentField"), String)) Then
-                        strSplit = Split(CType(pdrRule("AndDocumentField"), String), "|")
+                        strSplit = Split(CType(pdrRule("AndDocumentField"), String), pcstrSeparator)
                         cboAndDocField.SelectedValue = strSplit(0)
                         cboAndMacro.SelectedValue = strSplit(1)
                         txtAndValue.Text = strSplit(2)

@@ -219,25 +219,25 @@ Partial Public Class frmRuleWizard
     Private Sub updateSummary()
         lblSummaryName.Text = txtName.Text
         If Not String.IsNullOrEmpty(cboDocType2.Text) Then
-            lblSummaryDocType.Text = cboDocType1.Text & "|" & cboDocType2.Text
+            lblSummaryDocType.Text = cboDocType1.Text & pcstrSeparator & cboDocType2.Text
         Else
             lblSummaryDocType.Text = cboDocType1.Text
         End If
         If Not String.IsNullOrEmpty(cboDocType3.Text) Then
-            lblSummaryDocType.Text = lblSummaryDocType.Text & "|" & cboDocType3.Text
+            lblSummaryDocType.Text = lblSummaryDocType.Text & pcstrSeparator & cboDocType3.Text
         End If
         If Not String.IsNullOrEmpty(cboDocStatus2.Text) Then
-            lblSummaryDocStatus.Text = cboDocStatus1.Text & "|" & cboDocStatus2.Text
+            lblSummaryDocStatus.Text = cboDocStatus1.Text & pcstrSeparator & cboDocStatus2.Text
         Else
             lblSummaryDocStatus.Text = cboDocStatus1.Text
         End If
         If Not String.IsNullOrEmpty(cboDocStatus3.Text) Then
-            lblSummaryDocStatus.Text = lblSummaryDocStatus.Text & "|" & cboDocStatus3.Text
+            lblSummaryDocStatus.Text = lblSummaryDocStatus.Text & pcstrSeparator & cboDocStatus3.Text
         End If
         ' The extra-condition label is only written when a field is chosen, joined as
         ' field|macro|value from the display text.
         If Not String.IsNullOrEmpty(cboAndDocField.Text) Then
-            lblSummaryAndDocField.Text = cboAndDocField.Text & "|" & cboAndMacro.Text & "|" & txtAndValue.Text
+            lblSummaryAndDocField.Text = cboAndDocField.Text & pcstrSeparator & cboAndMacro.Text & pcstrSeparator & txtAndValue.Text
         End If
         lblSummaryErrorLevel.Text = cboErrorLevel.Text
         lblSummaryValidationLevel.Text = cboValidationLevel.Text
@@ -274,26 +274,26 @@ Partial Public Class frmRuleWizard
         pdrRule("Name") = txtName.Text
         Dim strValue As String
         If Not String.IsNullOrEmpty(cboDocType2.Text) Then
-            strValue = cboDocType1.Text & "|" & cboDocType2.Text
+            strValue = cboDocType1.Text & pcstrSeparator & cboDocType2.Text
         Else
             strValue = cboDocType1.Text
         End If
-        If Not String.IsNullOrEmpty(cboDocType3.Text) Then strValue &= "|" & cboDocType3.Text
+        If Not String.IsNullOrEmpty(cboDocType3.Text) Then strValue &= pcstrSeparator & cboDocType3.Text
         pdrRule("DocumentType") = strValue
 
         If Not String.IsNullOrEmpty(cboDocStatus2.Text) Then
-            strValue = cboDocStatus1.Text & "|" & cboDocStatus2.Text
+            strValue = cboDocStatus1.Text & pcstrSeparator & cboDocStatus2.Text
         Else
             strValue = cboDocStatus1.Text
         End If
-        If Not String.IsNullOrEmpty(cboDocStatus3.Text) Then strValue &= "|" & cboDocStatus3.Text
+        If Not String.IsNullOrEmpty(cboDocStatus3.Text) Then strValue &= pcstrSeparator & cboDocStatus3.Text
         pdrRule("DocumentStatus") = strValue
         If String.IsNullOrEmpty(cboAndDocField.Text) Then
             pdrRule("AndDocumentField") = String.Empty
         Else
             ' This is stored as three "|"-separated parts: field value, macro value and the typed
             ' value. For example, "F|M|10".
-            pdrRule("AndDocumentField") = cboAndDocField.SelectedValue & "|" & cboAndMacro.SelectedValue & "|" & txtAndValue.Text
+            pdrRule("AndDocumentField") = cboAndDocField.SelectedValue & pcstrSeparator & cboAndMacro.SelectedValue & pcstrSeparator & txtAndValue.Text
         End If
         pdrRule("ErrorLevel") = cboErrorLevel.SelectedValue
         pdrRule("ValidationLevel") = cboValidationLevel.SelectedValue
